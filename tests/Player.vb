@@ -1,0 +1,124 @@
+Imports System.Configuration
+Imports System.Reflection
+Imports System.Threading
+Imports nazo250.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Plays the game's forms as a player does: on one STA thread with its own message loop, with
+''' clicks, mouse moves and keys raised on the controls, and with the message boxes answered.
+''' </summary>
+Friend Module Player
+    ''' <summary>
+    ''' The game's default form instances, one set per thread as in the game.
+    ''' </summary>
+    Public ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    Public ReadOnly Property Settings As MySettings
+        Get
+            Return MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Runs a test on a new thread with every setting at its default, then closes what is left.
+    ''' </summary>
+    Public Sub Play(body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Try
+                    For Each p As SettingsProperty In Settings.Properties
+                        Settings(p.Name) = Convert.ChangeType(p.DefaultValue, p.PropertyType)
+                    Next
+                    body()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>
+    ''' Lets the message loop run for the given time, or until the condition holds.
+    ''' </summary>
+    Public Sub Pump(ms As Integer, Optional until As Func(Of Boolean) = Nothing)
+        Dim sw = Diagnostics.Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            If until IsNot Nothing AndAlso until() Then Exit Do
+            Thread.Sleep(10)
+        Loop While sw.ElapsedMilliseconds < ms
+    End Sub
+
+    Private Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>
+    ''' A left click, which reaches the control only while it can be seen and is enabled.
+    ''' </summary>
+    Public Sub Click(c As Control)
+        If c.Visible AndAlso c.Enabled Then
+            Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+            Raise(c, "OnClick", EventArgs.Empty)
+            Raise(c, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        End If
+    End Sub
+
+    Public Sub MouseMove(c As Control, Optional x As Integer = 1, Optional y As Integer = 1)
+        Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
+    End Sub
+
+    Public Sub Key(c As Control, k As Keys)
+        Raise(c, "OnKeyDown", New KeyEventArgs(k))
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action and answers each modal window it opens, in turn, with the next answer: a
+    ''' DialogResult for a message box (OK beyond the answers given), an Action(Of Form) for another
+    ''' dialog (closed beyond them). Returns a message box as "caption|text|default button" and another
+    ''' dialog as its caption.
+    ''' </summary>
+    Public Function Boxes(action As Action, ParamArray answers() As Object) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim handled As New HashSet(Of Form)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
+                    Dim answer = If(seen.Count < answers.Length, answers(seen.Count), Nothing)
+                    Dim t = f.GetType()
+                    If t.Name = "MessageBoxForm" Then
+                        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                        seen.Add(f.Text & "|" & t.GetField("msgbox_text", flags).GetValue(f) & "|" & t.GetField("msgbox_default", flags).GetValue(f).ToString())
+                        f.DialogResult = If(answer Is Nothing, DialogResult.OK, CType(answer, DialogResult))
+                    Else
+                        seen.Add(f.Text)
+                        If answer Is Nothing Then f.Close() Else CType(answer, Action(Of Form))(f)
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+End Module
