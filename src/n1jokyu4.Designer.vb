@@ -174,7 +174,7 @@ Partial Class n1jokyu4
         'n1jokyu4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(276, 145)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Button1)

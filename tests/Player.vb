@@ -63,15 +63,21 @@ Friend Module Player
         Loop While sw.ElapsedMilliseconds < ms
     End Sub
 
-    Private Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    ''' <summary>
+    ''' Raises what the player's input raises: the protected On... method of a control or timer.
+    ''' </summary>
+    Public Sub Raise(target As Object, name As String, e As EventArgs)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     ''' <summary>
-    ''' A left click, which reaches the control only while it can be seen and is enabled.
+    ''' A left click, which reaches the control only while it is enabled and can be seen, inside its
+    ''' window's client area.
     ''' </summary>
     Public Sub Click(c As Control)
-        If c.Visible AndAlso c.Enabled Then
+        Dim form = c.FindForm()
+        Dim inside = form Is Nothing OrElse form Is c OrElse form.ClientRectangle.IntersectsWith(form.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))
+        If c.Visible AndAlso c.Enabled AndAlso inside Then
             Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
             Raise(c, "OnClick", EventArgs.Empty)
             Raise(c, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
@@ -87,6 +93,52 @@ Friend Module Player
     End Sub
 
     ''' <summary>
+    ''' Drags the scroll bar's thumb to the value, raising what Mono raises for a drag.
+    ''' </summary>
+    Public Sub Drag(bar As ScrollBar, value As Integer)
+        bar.Value = value
+        Raise(bar, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbTrack, value))
+        Raise(bar, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, bar.Value))
+    End Sub
+
+    ''' <summary>
+    ''' Real X input (pointer, buttons, keys) through xdotool, for the stages that read the
+    ''' pointer's place, the buttons or the modifier keys held.
+    ''' </summary>
+    Public Sub Xdo(args As String)
+        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False}).WaitForExit()
+        Pump(150)
+    End Sub
+
+    Public Function Center(c As Control) As String
+        Dim p = c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2))
+        Return p.X & " " & p.Y
+    End Function
+
+    ''' <summary>
+    ''' Opens a stage from its menu button; the menu's clock then reads 7 seconds.
+    ''' </summary>
+    Public Sub Open(menuButton As String)
+        Forms.main.Show()
+        Boxes(Sub() Click(Forms.main.Controls.Find(menuButton, True)(0)))
+        Forms.main.Timer1.Tag = 7
+    End Sub
+
+    ''' <summary>
+    ''' Checks what every clear does: its one message, the red menu button, the cleared flag, the
+    ''' seconds on the menu's clock added once, and the menu back.
+    ''' </summary>
+    Public Sub Cleared(seen As List(Of String), message As String, menuButton As String, stage As String)
+        Assert.Equal({message}, seen)
+        Assert.Equal(Color.Red, Forms.main.Controls.Find(menuButton, True)(0).ForeColor)
+        Assert.True(CBool(Settings(stage & "c")))
+        Assert.False(Forms.main.Timer1.Enabled)
+        Assert.InRange(CInt(Forms.main.Timer1.Tag), 7, 60)
+        Assert.Equal(CInt(Forms.main.Timer1.Tag), CInt(Settings(stage & "t")))
+        Assert.True(Forms.main.Visible)
+    End Sub
+
+    ''' <summary>
     ''' Runs the action and answers each modal window it opens, in turn, with the next answer: a
     ''' DialogResult for a message box (OK beyond the answers given), an Action(Of Form) for another
     ''' dialog (closed beyond them). Returns a message box as "caption|text|default button" and another
@@ -95,9 +147,11 @@ Friend Module Player
     Public Function Boxes(action As Action, ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
         Dim handled As New HashSet(Of Form)
+        Dim done = False
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                timer.Stop()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
                     Dim answer = If(seen.Count < answers.Length, answers(seen.Count), Nothing)
@@ -111,11 +165,13 @@ Friend Module Player
                         If answer Is Nothing Then f.Close() Else CType(answer, Action(Of Form))(f)
                     End If
                 Next
+                If Not done Then timer.Start()
             End Sub
         timer.Start()
         Try
             action()
         Finally
+            done = True
             timer.Stop()
             timer.Dispose()
         End Try
