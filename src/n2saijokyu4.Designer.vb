@@ -59,7 +59,7 @@ Partial Class n2saijokyu4
         Me.ClientSize = New System.Drawing.Size(310, 178)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.VScrollBar1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MinimizeBox = False
         Me.Name = "n2saijokyu4"

@@ -39,7 +39,8 @@ Public Class n2saijokyu4
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The hidden window appears only when the button is clicked while this form is maximized.
-        If Me.WindowState = FormWindowState.Maximized Then n2saijokyu4a.Show()
+        ' Mono never reports Maximized on 64-bit X11, so a window covering the working area counts too.
+        If Me.WindowState = FormWindowState.Maximized Or Me.Bounds.Contains(Screen.FromControl(Me).WorkingArea) Then n2saijokyu4a.Show()
     End Sub
 
     Private Sub n2saijokyu4_Load(sender As Object, e As EventArgs) Handles Me.Load

@@ -14,8 +14,7 @@ Public Class NewStageTests
     <Fact>
     Public Sub Jokyu2ClearsWithBothWindowsOnTheSpot()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button44)
+                 Open("Button44")
                  Dim stage = Forms.n2jokyu2, a = Forms.n2jokyu2a, b = Forms.n2jokyu2b
                  Assert.True(a.Visible And b.Visible)
                  Assert.Equal("押すな", stage.Button2.Text)
@@ -25,20 +24,15 @@ Public Class NewStageTests
                  Assert.False(stage.Button1.Enabled)
                  b.Location = Spot() + New Size(20, 20)
                  Assert.True(stage.Button1.Enabled)
-                 Dim seen = Boxes(Sub() Click(stage.Button1))
-                 Assert.Equal({"問題クリア！！|「押すな」って言われると余計に押したくなるものです|Button1"}, seen)
-                 Assert.True(Settings.n2jokyu2c)
-                 Assert.Equal(Color.Red, Forms.main.Button44.ForeColor)
+                 Cleared(Boxes(Sub() Click(stage.Button1)), "問題クリア！！|「押すな」って言われると余計に押したくなるものです|Button1", "Button44", "n2jokyu2")
                  Assert.False(a.Visible Or b.Visible Or stage.Visible)
-                 Assert.True(Forms.main.Visible)
              End Sub)
     End Sub
 
     <Fact>
     Public Sub Jokyu2SubWindowOffTheSpotLocksAgain()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button44)
+                 Open("Button44")
                  Dim stage = Forms.n2jokyu2
                  Forms.n2jokyu2a.Location = Spot() + New Size(11, 0)
                  Forms.n2jokyu2b.Location = Spot()
@@ -50,25 +44,19 @@ Public Class NewStageTests
     <Fact>
     Public Sub Cyukyu3ClearsInTheHiddenWindow()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button48)
+                 Open("Button48")
                  Dim stage = Forms.n2cyukyu3, hidden = Forms.n2cyukyu3a
                  Assert.True(New Rectangle(stage.Location, stage.Size).Contains(New Rectangle(hidden.Location, hidden.Size)))
                  stage.Left -= 300
-                 Dim seen = Boxes(Sub() Click(hidden.Label1))
-                 Assert.Equal({"問題クリア！！|このあたりからだんだんむずかしくなるよー|Button1"}, seen)
-                 Assert.True(Settings.n2cyukyu3c)
-                 Assert.Equal(Color.Red, Forms.main.Button48.ForeColor)
+                 Cleared(Boxes(Sub() Click(hidden.Label1)), "問題クリア！！|このあたりからだんだんむずかしくなるよー|Button1", "Button48", "n2cyukyu3")
                  Assert.False(stage.Visible Or hidden.Visible)
-                 Assert.True(Forms.main.Visible)
              End Sub)
     End Sub
 
     <Fact>
     Public Sub Saijokyu5ClearsAfterTheCodeAndTheCountdown()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button21)
+                 Open("Button21")
                  Dim stage = Forms.n1saijokyu5a, pad = Forms.n1saijokyu5b
                  Assert.True(stage.Visible And pad.Visible)
                  Dim buttons = {pad.Button10, pad.Button1, pad.Button2, pad.Button3, pad.Button4, pad.Button5, pad.Button6, pad.Button7, pad.Button8, pad.Button9}
@@ -96,22 +84,15 @@ Public Class NewStageTests
                  For i = 1 To 5
                      Click(last.Button1)
                  Next
-                 Forms.main.Timer1.Tag = 7
-                 Dim cleared = Boxes(Sub() Click(last.Button2))
-                 Assert.Equal({"問題クリア！！|ナゾってウイン2もやってね|Button1"}, cleared)
-                 Assert.True(Settings.n1saijokyu5c)
-                 Assert.Equal(7, Settings.n1saijokyu5t)
-                 Assert.Equal(Color.Red, Forms.main.Button21.ForeColor)
+                 Cleared(Boxes(Sub() Click(last.Button2)), "問題クリア！！|ナゾってウイン2もやってね|Button1", "Button21", "n1saijokyu5")
                  Assert.False(stage.Visible Or last.Visible)
-                 Assert.True(Forms.main.Visible)
              End Sub)
     End Sub
 
     <Fact>
     Public Sub Saijokyu5OffTheSpotSaysWrong()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button36)
+                 Open("Button36")
                  Dim stage = Forms.n2saijokyu5
                  Cursor.Position = stage.Button1.PointToScreen(New Point(2, 2))
                  Dim answer As Form = Nothing
@@ -128,8 +109,7 @@ Public Class NewStageTests
     <Fact>
     Public Sub Master4ClearsWithTheFourthLetterTyped()
         Play(Sub()
-                 Forms.main.Show()
-                 Click(Forms.main.Button32)
+                 Open("Button32")
                  Dim stage = Forms.n2master4
                  Assert.Empty(Boxes(Sub() Click(stage.Button1)))
                  Click(stage.CheckBox4)
@@ -143,11 +123,7 @@ Public Class NewStageTests
                  Click(stage.CheckBox4)
                  Forms.n2master4d.Close()
                  Assert.False(stage.CheckBox4.Checked)
-                 Dim seen = Boxes(Sub() Click(stage.Button1))
-                 Assert.Equal({"問題クリアー！！|出来なくてトーゼン　出来ればきっとクレイジー！！" & vbCrLf & "（ナゾってウイン2キャッチフレーズより）|Button1"}, seen)
-                 Assert.True(Settings.n2master4c)
-                 Assert.Equal(Color.Red, Forms.main.Button32.ForeColor)
-                 Assert.True(Forms.main.Visible)
+                 Cleared(Boxes(Sub() Click(stage.Button1)), "問題クリアー！！|出来なくてトーゼン　出来ればきっとクレイジー！！" & vbCrLf & "（ナゾってウイン2キャッチフレーズより）|Button1", "Button32", "n2master4")
              End Sub)
     End Sub
 End Class

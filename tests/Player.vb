@@ -46,8 +46,9 @@ Friend Module Player
                 End Try
             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        t.Join()
+        If Not t.Join(120000) Then Throw New TimeoutException("the game still waits, a window may be left open")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
@@ -144,9 +145,14 @@ Friend Module Player
     ''' dialog (closed beyond them). Returns a message box as "caption|text|default button" and another
     ''' dialog as its caption.
     ''' </summary>
+    ''' <summary>
+    ''' The modal windows being answered, so that a nested Boxes leaves its caller's dialog alone.
+    ''' </summary>
+    Private ReadOnly handled As New HashSet(Of Form)
+
     Public Function Boxes(action As Action, ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
-        Dim handled As New HashSet(Of Form)
+        Dim mine As New List(Of Form)
         Dim done = False
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -154,6 +160,7 @@ Friend Module Player
                 timer.Stop()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
+                    mine.Add(f)
                     Dim answer = If(seen.Count < answers.Length, answers(seen.Count), Nothing)
                     Dim t = f.GetType()
                     If t.Name = "MessageBoxForm" Then
@@ -174,6 +181,7 @@ Friend Module Player
             done = True
             timer.Stop()
             timer.Dispose()
+            handled.ExceptWith(mine)
         End Try
         Return seen
     End Function
