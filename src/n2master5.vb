@@ -94,7 +94,12 @@ Public Class n2master5
             ' TextBox2 is read-only, so the sent character is not added to its text. The phrase
             ' contains none of SendKeys' special characters (+ ^ % ~ ( ) { } [ ]). Any that are
             ' added later must be wrapped in braces, or they will be sent as modifiers or groups.
-            SendKeys.Send(seikai.Substring(seikaimoji - 1, 1))
+            ' Mono's SendKeys cannot type characters beyond Latin-1 and throws for them; there the
+            ' character is not sent and the cycle goes on.
+            Try
+                SendKeys.Send(seikai.Substring(seikaimoji - 1, 1))
+            Catch ex As IndexOutOfRangeException
+            End Try
             ' 20 is the length of seikai: 19 characters plus the trailing full-width space. After
             ' the space, the index wraps back to the first character. If the phrase changes, this
             ' bound must change too, or Substring throws once seikaimoji passes the end.

@@ -106,9 +106,27 @@ Friend Module Player
     ''' Real X input (pointer, buttons, keys) through xdotool, for the stages that read the
     ''' pointer's place, the buttons or the modifier keys held.
     ''' </summary>
-    Public Sub Xdo(args As String)
-        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False}).WaitForExit()
-        Pump(150)
+    Public Function Xdo(args As String, Optional settle As Integer = 150) As String
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Pump(settle)
+        Return output
+    End Function
+
+    ''' <summary>
+    ''' Runs the action with a window manager on the display, as a player's desktop has: only it
+    ''' maximizes windows and makes one active.
+    ''' </summary>
+    Public Sub WithWindowManager(action As Action)
+        Dim manager = Diagnostics.Process.Start("openbox")
+        Try
+            Pump(1000)
+            action()
+        Finally
+            manager.Kill()
+            manager.WaitForExit()
+        End Try
     End Sub
 
     Public Function Center(c As Control) As String

@@ -187,32 +187,28 @@ Public Class Win2StageTests
         Play(Sub()
                  Open("Button37")
                  Dim s = Forms.n2saijokyu4
-                 ' Only a window manager maximizes a window.
-                 Dim manager = Diagnostics.Process.Start("openbox")
-                 Try
-                     Pump(1000)
-                     Drag(s.VScrollBar1, 10)
-                     Click(s.Button1)
-                     Assert.False(Forms.n2saijokyu4a.Visible)
-                     s.WindowState = FormWindowState.Maximized
-                     Pump(3000, Function() s.Bounds.Contains(Screen.FromControl(s).WorkingArea))
-                     Drag(s.VScrollBar1, 1)
-                     Click(s.Button1)
-                     Dim tiny = Forms.n2saijokyu4a
-                     Assert.True(tiny.Visible)
-                     Pump(1600, Function() Not tiny.Visible)
-                     Assert.False(tiny.Visible)
-                     Assert.False(s.Button1.Enabled)
-                     Drag(s.VScrollBar1, 10)
-                     Click(s.Button1)
-                     tiny = Forms.n2saijokyu4a
-                     Click(tiny)
-                     Assert.True(tiny.Label4.Visible)
-                     Cleared(Boxes(Sub() Click(tiny.Label4)), "問題クリアー！！|ナゾってウインはパソコンをこよなく愛する人たちのために作られたゲームです" & vbCrLf & "（ナゾってウイン2キャッチフレーズより）|Button1", "Button37", "n2saijokyu4")
-                     Assert.False(s.Visible Or tiny.Visible)
-                 Finally
-                     manager.Kill()
-                 End Try
+                 WithWindowManager(
+                     Sub()
+                         Drag(s.VScrollBar1, 10)
+                         Click(s.Button1)
+                         Assert.False(Forms.n2saijokyu4a.Visible)
+                         s.WindowState = FormWindowState.Maximized
+                         Pump(3000, Function() s.Bounds.Contains(Screen.FromControl(s).WorkingArea))
+                         Drag(s.VScrollBar1, 1)
+                         Click(s.Button1)
+                         Dim tiny = Forms.n2saijokyu4a
+                         Assert.True(tiny.Visible)
+                         Pump(1600, Function() Not tiny.Visible)
+                         Assert.False(tiny.Visible)
+                         Assert.False(s.Button1.Enabled)
+                         Drag(s.VScrollBar1, 10)
+                         Click(s.Button1)
+                         tiny = Forms.n2saijokyu4a
+                         Click(tiny)
+                         Assert.True(tiny.Label4.Visible)
+                         Cleared(Boxes(Sub() Click(tiny.Label4)), "問題クリアー！！|ナゾってウインはパソコンをこよなく愛する人たちのために作られたゲームです" & vbCrLf & "（ナゾってウイン2キャッチフレーズより）|Button1", "Button37", "n2saijokyu4")
+                         Assert.False(s.Visible Or tiny.Visible)
+                     End Sub)
              End Sub)
     End Sub
 
