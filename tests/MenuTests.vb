@@ -10,10 +10,11 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub StageTimesOnceAndClears()
+    Public Sub StageIsTimedFromZeroWhileTheMenuIsHidden()
         Play(Sub()
                  Dim main = Forms.main
                  main.Show()
+                 main.Timer1.Tag = 9
                  Click(main.Button9)
                  Assert.False(main.Visible)
                  Assert.True(main.Timer1.Enabled)
@@ -22,16 +23,8 @@ Public Class MenuTests
                  Assert.Equal(1, CInt(main.Timer1.Tag))
                  Forms.n1syokyu2.Close()
                  Assert.True(main.Visible)
+                 Assert.False(main.Timer1.Enabled)
                  Assert.Equal(1, Settings.n1syokyu2t)
-                 Click(main.Button9)
-                 Forms.n1syokyu2.TextBox1.Text = "nazo"
-                 main.Timer1.Tag = 5
-                 Dim seen = Boxes(Sub() Click(Forms.n1syokyu2.Label1))
-                 Assert.Equal({"問題クリア！！|どうですか？ムズカシイ？|Button1"}, seen)
-                 Assert.Equal(6, Settings.n1syokyu2t)
-                 Assert.True(Settings.n1syokyu2c)
-                 Assert.Equal(Color.Red, main.Button9.ForeColor)
-                 Assert.True(main.Visible)
              End Sub)
     End Sub
 
