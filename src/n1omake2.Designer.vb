@@ -100,6 +100,7 @@ Partial Class n1omake2
         'n1omake2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        ' Not scaled by font: the stage works in exact pixels, and Mono's default font is larger.
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(304, 282)
         Me.Controls.Add(Me.Label6)

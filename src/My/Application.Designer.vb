@@ -1,10 +1,6 @@
 Namespace My
 
-    'メモ: このファイルは自動生成されます。直接変更しないでください。変更を行う場合、
-    ' またはこのファイルでビルド エラーが発生した場合は、プロジェクト デザイナーに
-    ' 移動し ([プロパティ] に移動するか、ソリューション エクスプローラーでプロジェクト ノードを
-    ' ダブルクリックします)、[アプリケーション] タブで変更を行います。
-    '
+    ' The start: the menu is the main form, and the settings are saved when it closes.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
