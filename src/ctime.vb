@@ -582,6 +582,14 @@ Public Class ctime
             s = playtime Mod 60
             Label4.Text = Label4.Text & h & "時間" & m & "分" & s & "秒"
         End If
+        ' Where lines are taller than the designer's 12 pixels, as on Mono, the boxes grow to show
+        ' every row, and the buttons and the window move down with them.
+        Dim grow = Math.Max(0, GroupBox2.PreferredSize.Height - GroupBox2.Height)
+        GroupBox1.Height += grow
+        GroupBox2.Height += grow
+        Button1.Top += grow
+        Button2.Top += grow
+        Me.Height += grow
     End Sub
     ''' <summary>
     ''' Only closes this window. Saved progress is not touched.

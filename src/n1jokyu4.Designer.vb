@@ -157,7 +157,7 @@ Partial Class n1jokyu4
         '
         Me.Button1.Location = New System.Drawing.Point(14, 302)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(62, 21)
+        Me.Button1.Size = New System.Drawing.Size(62, 23)
         Me.Button1.TabIndex = 12
         Me.Button1.Text = "判定"
         Me.Button1.UseVisualStyleBackColor = True

@@ -11,10 +11,10 @@ Public Class n2saijokyu4a
     End Sub
 
     Private Sub n2saijokyu4a_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The window starts at 2x2. A click grows it to 18x18 so the 16x16 close mark at (1,1)
-        ' fits.
-        Me.Height = 2
-        Me.Width = 2
+        ' The window starts at 2x2, or at the smallest window the system allows. A click grows it to
+        ' 18x18 so the 16x16 close mark at (1,1) fits. Mono wraps a Height or Width this small to a
+        ' huge window far off the screen, but not a ClientSize.
+        Me.ClientSize = New Size(2, 2)
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick

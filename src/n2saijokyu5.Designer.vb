@@ -188,7 +188,8 @@ Partial Class n2saijokyu5
         'n2saijokyu5
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        ' Not scaled by font: the stage grows the window and finds its spot in exact pixels, and Mono's default font is larger.
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(284, 164)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label12)

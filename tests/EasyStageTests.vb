@@ -171,6 +171,11 @@ Public Class EasyStageTests
                  Dim s = Forms.n1jokyu4
                  Drag(s.VScrollBar1, 369)
                  Assert.Equal(369, s.Height)
+                 ' 判定 is high enough for its caption to be drawn.
+                 Pump(300)
+                 Dim shot As New Bitmap(s.Button1.Width, s.Button1.Height)
+                 Graphics.FromImage(shot).CopyFromScreen(s.Button1.PointToScreen(Point.Empty), Point.Empty, shot.Size)
+                 Assert.Contains(True, From x In Enumerable.Range(0, shot.Width) From y In Enumerable.Range(0, shot.Height) Select shot.GetPixel(x, y).GetBrightness() < 0.3)
                  s.ComboBox1.SelectedIndex = 2
                  s.ComboBox2.SelectedIndex = 1
                  s.ComboBox3.SelectedIndex = 3

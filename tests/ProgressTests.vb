@@ -114,6 +114,10 @@ Public Class ProgressTests
                  Assert.Equal("1時間2分5秒", rows(report.Label2)(Array.IndexOf(rows(report.Label1), "練習3")))
                  Assert.Equal("クリアしてません", rows(report.Label2)(Array.IndexOf(rows(report.Label1), "初級1")))
                  Assert.Equal("1時間30分0秒", rows(report.Label4)(Array.IndexOf(rows(report.Label3), "マスター5")))
+                 For Each c As Control In {report.Label1, report.Label2, report.Label3, report.Label4, report.GroupBox1, report.GroupBox2, report.Button1}
+                     Assert.True(c.Parent.DisplayRectangle.Contains(c.Bounds), c.Name)
+                 Next
+                 Assert.True(report.Button1.Top > report.GroupBox2.Bottom And Screen.FromControl(report).WorkingArea.Contains(report.Bounds))
                  Click(report.Button1)
                  Assert.False(report.Visible)
              End Sub)

@@ -204,6 +204,9 @@ Public Class Win2StageTests
                          Drag(s.VScrollBar1, 10)
                          Click(s.Button1)
                          tiny = Forms.n2saijokyu4a
+                         Pump(300)
+                         Dim area = Screen.FromControl(s).Bounds
+                         Assert.True(area.Contains(tiny.Bounds) And tiny.Bounds.Contains(area.Width \ 2, area.Height \ 2))
                          Click(tiny)
                          Assert.True(tiny.Label4.Visible)
                          Cleared(Boxes(Sub() Click(tiny.Label4)), "問題クリアー！！|ナゾってウインはパソコンをこよなく愛する人たちのために作られたゲームです" & vbCrLf & "（ナゾってウイン2キャッチフレーズより）|Button1", "Button37", "n2saijokyu4")
@@ -221,6 +224,7 @@ Public Class Win2StageTests
                  Cursor.Position = s.Button1.PointToScreen(New Point(130, 70))
                  Click(s.Button1)
                  Assert.True(s.Button2.Enabled)
+                 Assert.True(s.ClientRectangle.Contains(s.Button2.Bounds) And s.ClientRectangle.Contains(s.Button3.Bounds))
                  Click(s.Button2)
                  Assert.Empty(Boxes(Sub() Click(s.Label2)))
                  Click(s.Button3)
