@@ -6,11 +6,14 @@ Public Class n2jokyu3
 
     Private Sub HScrollBar1_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar1.ValueChanged
         ' Only values 380 to 385 show the blank icon; with LargeChange 1 the bar can reach 800.
+        ' The replaced icon is released.
+        Dim old As Icon = Me.Icon
         If HScrollBar1.Value >= 380 And HScrollBar1.Value <= 385 Then
             Me.Icon = New Icon(Me.GetType(), "nazo250none.ico")
         Else
             Me.Icon = New Icon(Me.GetType(), "nazo250.ico")
         End If
+        old.Dispose()
     End Sub
 
     Private Sub n2jokyu3_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

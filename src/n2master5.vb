@@ -145,6 +145,10 @@ Public Class n2master5
             Me.BackColor = Color.Black
         Else
             Timer1.Enabled = False
+            ' A fade still running ends at once, as Timer2 ends it, so it cannot darken this tab.
+            Timer2.Enabled = False
+            x = 255
+            TabPage3.BackColor = Color.Black
             Me.BackColor = SystemColors.Control
         End If
         ' The clear-time labels are emptied so a time from the last group shown on the times tab

@@ -42,7 +42,10 @@ Public Class n2saijokyu3
         g.DrawLine(Pens.Black, 150, 150, x + 150, y + 150)
 
         g.Dispose()
+        ' The last tick's picture is released once the new one is shown.
+        Dim old As Image = PictureBox1.Image
         PictureBox1.Image = bmp
+        If old IsNot Nothing Then old.Dispose()
 
         Text = "最上級3   " & TimeString
 

@@ -176,7 +176,10 @@ Public Class Win2StageTests
                  Dim s = Forms.n2saijokyu3
                  Pump(300)
                  Assert.Matches("^最上級3   \d\d:\d\d:\d\d$", s.Text)
-                 Assert.NotNull(s.PictureBox1.Image)
+                 Dim shown = s.PictureBox1.Image
+                 Assert.NotNull(shown)
+                 Pump(300, Function() s.PictureBox1.Image IsNot shown)
+                 Assert.Throws(Of ArgumentException)(Function() shown.Width)
                  s.Close()
                  Assert.True(Forms.main.Visible)
              End Sub)
