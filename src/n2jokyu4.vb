@@ -3,7 +3,8 @@ Public Class n2jokyu4
     Private Sub n2jokyu4_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' No MouseLeave comes when the form closes under the pointer, so the Hide from MouseEnter
         ' is undone here.
-        If ClientRectangle.Contains(PointToClient(Cursor.Position)) AndAlso GetChildAtPoint(PointToClient(Cursor.Position)) Is Nothing Then Cursor.Show()
+        Dim pointer As Point = PointToClient(Cursor.Position)
+        If ClientRectangle.Contains(pointer) AndAlso GetChildAtPoint(pointer) Is Nothing Then Cursor.Show()
         main.Visible = True
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
