@@ -158,16 +158,16 @@ Friend Module Player
     End Sub
 
     ''' <summary>
+    ''' The modal windows being answered, so that a nested Boxes leaves its caller's dialog alone.
+    ''' </summary>
+    Private ReadOnly handled As New HashSet(Of Form)
+
+    ''' <summary>
     ''' Runs the action and answers each modal window it opens, in turn, with the next answer: a
     ''' DialogResult for a message box (OK beyond the answers given), an Action(Of Form) for another
     ''' dialog (closed beyond them). Returns a message box as "caption|text|default button" and another
     ''' dialog as its caption.
     ''' </summary>
-    ''' <summary>
-    ''' The modal windows being answered, so that a nested Boxes leaves its caller's dialog alone.
-    ''' </summary>
-    Private ReadOnly handled As New HashSet(Of Form)
-
     Public Function Boxes(action As Action, ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
         Dim mine As New List(Of Form)
