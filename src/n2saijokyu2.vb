@@ -25,10 +25,9 @@ Public Class n2saijokyu2
         ' before calling Close, so this branch is skipped on that path.
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
-            ' Val turns the tag into a Double and CInt rounds the sum back to an Integer. For
-            ' example, 120 plus a tag of "35" gives 155. CInt rounds halves to even and throws
-            ' OverflowException outside the Integer range.
-            My.Settings.n2saijokyu2t = CInt(My.Settings.n2saijokyu2t + Val(main.Timer1.Tag))
+            ' Val turns the tag into a Double, and storing the sum in the Integer setting rounds
+            ' it back. For example, 120 plus a tag of "35" gives 155.
+            My.Settings.n2saijokyu2t = My.Settings.n2saijokyu2t + Val(main.Timer1.Tag)
         End If
     End Sub
 
@@ -558,7 +557,7 @@ Public Class n2saijokyu2
         ' and does not add the time again.
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
-            My.Settings.n2saijokyu2t = CInt(My.Settings.n2saijokyu2t + Val(main.Timer1.Tag))
+            My.Settings.n2saijokyu2t = My.Settings.n2saijokyu2t + Val(main.Timer1.Tag)
         End If
         MessageBox.Show("クリアメッセージのネタがないよー", "問題クリア！！")
         ' Marking the stage on main's Button39 and saving the cleared flag come after the message
