@@ -26,7 +26,7 @@ Public Class n2jokyu3
             main.Visible = True
             If main.Timer1.Enabled = True Then
                 main.Timer1.Enabled = False
-                My.Settings.n2jokyu3t += (Val(main.Timer1.Tag))
+                My.Settings.n2jokyu3t += Val(main.Timer1.Tag)
             End If
         End If
     End Sub
@@ -38,7 +38,7 @@ Public Class n2jokyu3
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
-            My.Settings.n2jokyu3t += (Val(main.Timer1.Tag))
+            My.Settings.n2jokyu3t += Val(main.Timer1.Tag)
         End If
         MessageBox.Show("勤務中にナゾってするな！（結構いる）", "問題クリア！！")
         main.Button43.ForeColor = Color.Red

@@ -8,7 +8,7 @@ Public Class n2jokyu4
         main.Visible = True
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
-            My.Settings.n2jokyu4t += (Val(main.Timer1.Tag))
+            My.Settings.n2jokyu4t += Val(main.Timer1.Tag)
         End If
     End Sub
 
@@ -51,7 +51,7 @@ Public Class n2jokyu4
         ' once.
         If main.Timer1.Enabled = True Then
             main.Timer1.Enabled = False
-            My.Settings.n2jokyu4t += (Val(main.Timer1.Tag))
+            My.Settings.n2jokyu4t += Val(main.Timer1.Tag)
         End If
         MessageBox.Show("ちなみに、問題1つ考えるのに2週間かかりました", "問題クリア！！")
         main.Button42.ForeColor = Color.Red

@@ -16,12 +16,12 @@ Public Class n2master4d
             Label1.Text = Chr(a)
             ' Keeps the first three characters and replaces the rest with the letter: "ABCD" with
             ' Q pressed becomes "ABCQ".
-            n2master4.Button1.Text = (n2master4.Button1.Text).Substring(0, 3) + Label1.Text
+            n2master4.Button1.Text = n2master4.Button1.Text.Substring(0, 3) + Label1.Text
         End If
 
     End Sub
 
     Private Sub n2master4d_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = (n2master4.Button1.Text).Substring(3)
+        Label1.Text = n2master4.Button1.Text.Substring(3)
     End Sub
 End Class
