@@ -100,10 +100,8 @@ Public Class n2master5
                 SendKeys.Send(seikai.Substring(seikaimoji - 1, 1))
             Catch ex As IndexOutOfRangeException
             End Try
-            ' 20 is the length of seikai: 19 characters plus the trailing full-width space. After
-            ' the space, the index wraps back to the first character. If the phrase changes, this
-            ' bound must change too, or Substring throws once seikaimoji passes the end.
-            If seikaimoji = 20 Then
+            ' After the trailing full-width space, the index wraps back to the first character.
+            If seikaimoji = seikai.Length Then
                 seikaimoji = 1
             Else
                 seikaimoji += 1
