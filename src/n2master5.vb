@@ -2,19 +2,19 @@ Imports System.Runtime.InteropServices
 
 Public Class n2master5
     ''' <summary>
-    ''' These are flag values for dwFlags. FLASH_ALL is the two lower bits together: caption and
+    ''' These are flag values for dwFlags. FLASHW_ALL is the two lower bits together: caption and
     ''' taskbar button.
     ''' </summary>
-    Const FLASH_CAPTION As Integer = &H1     'キャプションだけ反転
-    Const FLASH_TRAY As Integer = &H2      'ボタンだけ反転
-    Const FLASH_ALL As Integer = &H3      '全部反転
+    Const FLASHW_CAPTION As Integer = &H1     'キャプションだけ反転
+    Const FLASHW_TRAY As Integer = &H2      'ボタンだけ反転
+    Const FLASHW_ALL As Integer = &H3      '全部反転
 
     ''' <summary>
     ''' This mirrors the Win32 FLASHWINFO layout, passed by reference to FlashWindowEx. The fields
     ''' must keep this order and these sizes, because a VB structure is marshalled in declaration
     ''' order.
     ''' </summary>
-    Private Structure FLASHINFO
+    Private Structure FLASHWINFO
         Public cbsize As Int32                       '構造体後サイズ
         Public hwnd As IntPtr                       '反転対象ウィンドウハンドル
         Public dwFlags As Int32                       '反転対象
@@ -22,7 +22,7 @@ Public Class n2master5
         Public dwTimeout As Int32                       '反転間隔(ミリ秒)
     End Structure
 
-    Private Declare Function FlashWindowEx Lib "user32.dll" (ByRef pfwi As FLASHINFO) As Integer
+    Private Declare Function FlashWindowEx Lib "user32.dll" (ByRef pfwi As FLASHWINFO) As Integer
 
     ''' <summary>
     ''' These are scratch values for the time display, overwritten on each use.
@@ -71,12 +71,12 @@ Public Class n2master5
         ' persist while the tab is left, so the cycle resumes where it stopped.
         If ProgressBar1.Value = 100 Then
             ProgressBar1.Value = 0
-            Dim fi As New FLASHINFO()
+            Dim fi As New FLASHWINFO()
             ' FlashWindowEx reads the structure size from cbsize. It must equal the marshalled
-            ' size of FLASHINFO.
+            ' size of FLASHWINFO.
             fi.cbsize = Marshal.SizeOf(fi)
             fi.hwnd = Me.Handle
-            fi.dwFlags = FLASH_ALL
+            fi.dwFlags = FLASHW_ALL
             fi.uCount = 1
             ' A zero timeout means the system cursor blink rate. uCount 1 gives a single flash per
             ' character.
