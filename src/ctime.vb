@@ -610,24 +610,24 @@ Public Class ctime
     'セーブデータを初期化する
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         '初期化確認ボックスを表示するためのプログラム(前半)
-        Dim resutlt10 As DialogResult = MessageBox.Show("セーブデータを初期化してよろしいですか？",
+        Dim confirmResult As DialogResult = MessageBox.Show("セーブデータを初期化してよろしいですか？",
                                            "確認",
                                            MessageBoxButtons.YesNo,
                                            MessageBoxIcon.Exclamation,
                                            MessageBoxDefaultButton.Button2)
         '初期化確認ボックスを表示するためのプログラム(後半)　(再確認)
-        If resutlt10 = DialogResult.Yes Then
+        If confirmResult = DialogResult.Yes Then
             ' Only reached after Yes on the first prompt. Both prompts default to No (Button2), so
             ' pressing Enter twice does not wipe the data. Answering No at either prompt returns
             ' with the settings unchanged.
-            Dim resutlt12 As DialogResult = MessageBox.Show("初期化するとセーブデータは復元できません" & vbCrLf & "本当によろしいですか？",
+            Dim reconfirmResult As DialogResult = MessageBox.Show("初期化するとセーブデータは復元できません" & vbCrLf & "本当によろしいですか？",
                                            "再確認",
                                            MessageBoxButtons.YesNo,
                                            MessageBoxIcon.Exclamation,
                                            MessageBoxDefaultButton.Button2)
             ' Only this second Yes leads to the reset. The completion message is shown before the
             ' reset runs and the program ends.
-            If resutlt12 = DialogResult.Yes Then
+            If reconfirmResult = DialogResult.Yes Then
                 MessageBox.Show("セーブデータを初期化しました" & vbCrLf & "一旦、アプリケーションを閉じます",
                                            "初期化完了",
                                            MessageBoxButtons.OK,
