@@ -1,6 +1,6 @@
 Public Class n1saijokyu5c
-    Dim a As Integer
-    Dim b As Integer
+    Dim setting As Integer
+    Dim checkedBits As Integer
     Private Sub n1saijokyu5c_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Cleared first so only bits found in the other form's Tag end up checked; each Checked
         ' change fires CheckedChanged, which refreshes the Enabled states.
@@ -8,61 +8,61 @@ Public Class n1saijokyu5c
         CheckBox2.Checked = False
         CheckBox3.Checked = False
         CheckBox4.Checked = False
-        a = Val(n1saijokyu5b.Tag)
+        setting = Val(n1saijokyu5b.Tag)
         Text = n1saijokyu5b.設定ToolStripMenuItem.Text
-        If (a And 1) = 1 Then
+        If (setting And 1) = 1 Then
             CheckBox1.Checked = True
         End If
-        If (a And 2) = 2 Then
+        If (setting And 2) = 2 Then
             CheckBox2.Checked = True
         End If
-        If (a And 4) = 4 Then
+        If (setting And 4) = 4 Then
             CheckBox3.Checked = True
         End If
-        If (a And 8) = 8 Then
+        If (setting And 8) = 8 Then
             CheckBox4.Checked = True
         End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        a = 0
+        setting = 0
         If CheckBox1.Checked = True Then
-            a = a + 1
+            setting = setting + 1
         End If
         If CheckBox2.Checked = True Then
-            a = a + 2
+            setting = setting + 2
         End If
         If CheckBox3.Checked = True Then
-            a = a + 4
+            setting = setting + 4
         End If
         If CheckBox4.Checked = True Then
-            a = a + 8
+            setting = setting + 8
         End If
         ' Sum of the checked bits, for example bit0 plus bit2 gives 5; Load reads it back with
         ' Val.
-        n1saijokyu5b.Tag = a
+        n1saijokyu5b.Tag = setting
         Close()
     End Sub
 
     ''' <summary>
-    ''' Bit3 and bits 1-2 lock each other out: b of 8 or 9 disables bit1 and bit2, and b of 2 to 7
-    ''' disables bit3. Values 10 to 15 match no case and leave Enabled unchanged.
+    ''' Bit3 and bits 1-2 lock each other out: checkedBits of 8 or 9 disables bit1 and bit2, and
+    ''' checkedBits of 2 to 7 disables bit3. Values 10 to 15 match no case and leave Enabled unchanged.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged, CheckBox3.CheckedChanged, CheckBox2.CheckedChanged, CheckBox1.CheckedChanged
-        b = 0
+        checkedBits = 0
         If CheckBox1.Checked = True Then
-            b = b + 1
+            checkedBits = checkedBits + 1
         End If
         If CheckBox2.Checked = True Then
-            b = b + 2
+            checkedBits = checkedBits + 2
         End If
         If CheckBox3.Checked = True Then
-            b = b + 4
+            checkedBits = checkedBits + 4
         End If
         If CheckBox4.Checked = True Then
-            b = b + 8
+            checkedBits = checkedBits + 8
         End If
-        Select Case b
+        Select Case checkedBits
             Case 8, 9
                 CheckBox1.Enabled = True
                 CheckBox2.Enabled = False

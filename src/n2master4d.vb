@@ -1,5 +1,5 @@
 Public Class n2master4d
-    Dim a As Integer
+    Dim keyCode As Integer
 
     Private Sub n2master4d_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         n2master4.CheckBox4.Checked = False
@@ -9,11 +9,11 @@ Public Class n2master4d
     ByVal e As System.Windows.Forms.KeyEventArgs) _
     Handles Me.KeyDown
 
-        a = e.KeyCode
+        keyCode = e.KeyCode
 
         ' Letter key codes match uppercase ASCII, so Shift is ignored.
-        If (a >= Asc("A")) And (a <= Asc("Z")) Then
-            Label1.Text = Chr(a)
+        If (keyCode >= Asc("A")) And (keyCode <= Asc("Z")) Then
+            Label1.Text = Chr(keyCode)
             ' Keeps the first three characters and replaces the rest with the letter: "ABCD" with
             ' Q pressed becomes "ABCQ".
             n2master4.Button1.Text = n2master4.Button1.Text.Substring(0, 3) + Label1.Text
