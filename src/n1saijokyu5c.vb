@@ -46,7 +46,8 @@ Public Class n1saijokyu5c
 
     ''' <summary>
     ''' Bit3 and bits 1-2 lock each other out: checkedBits of 8 or 9 disables bit1 and bit2, and
-    ''' checkedBits of 2 to 7 disables bit3. Values 10 to 15 match no case and leave Enabled unchanged.
+    ''' checkedBits of 2 to 7 disables bit3. Values 10 to 15 match no case and leave Enabled
+    ''' unchanged.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged, CheckBox3.CheckedChanged, CheckBox2.CheckedChanged, CheckBox1.CheckedChanged
         checkedBits = 0
